@@ -32,11 +32,11 @@ Public Class shop
     End Sub
 
     ''' <summary>
-    ''' ByRef lets the caller's own count and price fields change. The labels are untyped, so .text
+    ''' ByRef lets the caller's own count and price fields change. The labels are As Object, so .text
     ''' is resolved at run time.
     ''' </summary>
     Public Sub Item_Buy(ByRef itemBought As Integer, ByRef itemPrice As Integer,
-    boughtLabel, priceLabel, itemBPS As Integer)
+    boughtLabel As Object, priceLabel As Object, itemBPS As Integer)
 
         'Auto calculates how many you can buy
         If maxSelected Then
