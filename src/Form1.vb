@@ -64,7 +64,7 @@ Public Class Form1
         prestige.Location = New Point(xPos + 420, yPos + 20)
     End Sub
 
-    Private Sub Form1_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub Form1_Disposed(sender As Object, e As EventArgs) Handles Me.FormClosed
         ' Shop and prestige are closed with the main form only while prestige.Reset is False. When
         ' it is True they are left open.
         If prestige.Reset = False Then
@@ -223,7 +223,7 @@ Public Class Form1
         myStream.WriteLine(prestige.prestigePtGain)
         myStream.WriteLine(prestige.prestigePts)
         myStream.WriteLine(prestige.prestigeNum)
-        ' Reset is saved with the rest because the Disposed handler reads it.
+        ' Reset is saved with the rest because the FormClosed handlers read it.
         myStream.WriteLine(prestige.Reset)
         myStream.WriteLine(prestige.tsBought)
         myStream.WriteLine(prestige.tsPrice)

@@ -65,7 +65,7 @@ Public Class prestige
     End Sub
 
     Private Sub prestige_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) _
-        Handles Me.Disposed
+        Handles Me.FormClosed
         ' A hard reset sets Reset before closing this form, so Form1 and shop are only closed when
         ' the form goes away another way.
         If Reset = False Then
@@ -168,7 +168,7 @@ Public Class prestige
             If options.sfx = True Then
                 My.Computer.Audio.Play(My.Resources.Buzz, AudioPlayMode.Background)
             End If
-            ' This has to be set before Me.Close, because the Disposed handler reads it.
+            ' This has to be set before Me.Close, because the FormClosed handler reads it.
             Reset = True
 
             Form1.berries = 0

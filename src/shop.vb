@@ -76,10 +76,10 @@ Public Class shop
     End Sub
 
     ''' <summary>
-    ''' When prestige.Reset is False, disposing the shop also closes Form1 and prestige. When it is
+    ''' When prestige.Reset is False, closing the shop also closes Form1 and prestige. When it is
     ''' True, both stay open.
     ''' </summary>
-    Private Sub shop_Disposed(sender As Object, e As EventArgs) Handles Me.Disposed
+    Private Sub shop_Disposed(sender As Object, e As EventArgs) Handles Me.FormClosed
         If prestige.Reset = False Then
             Form1.Close()
             prestige.Close()
