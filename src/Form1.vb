@@ -24,6 +24,7 @@ Public Class Form1
         PictureBox1.Image = My.Resources.berry
         Timer1.Start()
         ' Interval is set after Start, and a changed interval still applies to the running timer.
+        ' Each tick sets it again, since prestige, Hard Reset and Load Game change tickspeed.
         Timer1.Interval = tickspeed
         ' The string "0" is converted to index 0 by implicit conversion.
         options.ComboBox1.SelectedIndex = "0"
@@ -49,8 +50,8 @@ Public Class Form1
         stats.bEarned += bpt * multiplier
         BerryLabel.Text = "Berries: " & berries
         Label1.Text = "Berries/Tick: " & bpt * multiplier
-        ' This shows the tickspeed field. The tick rate only changes when that value is assigned
-        ' to Timer1.Interval.
+        ' The next tick comes tickspeed ms after this one, so the label tells the real rate.
+        Timer1.Interval = tickspeed
         Label2.Text = "Tick Speed: " & tickspeed & "ms"
 
     End Sub
@@ -307,8 +308,8 @@ Public Class Form1
         stats.lLost = myReader.ReadLine
         stats.lSpent = myReader.ReadLine
         stats.lGained = myReader.ReadLine
-        ' Nothing is redrawn here. The labels show loaded values only after the next Timer1 tick,
-        ' and Timer1.Interval keeps its current value.
+        ' Nothing is redrawn here. The labels show loaded values, and Timer1 takes the loaded tick
+        ' speed, only at the next Timer1 tick.
         myReader.Close()
 
     End Sub

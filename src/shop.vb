@@ -42,8 +42,11 @@ Public Class shop
         If maxSelected Then
             GetMaxAmt(itemPrice)
 
-            'And if the calcuated amount is 0
-            If buyAmount = 0 Then MsgBox("You cannot afford any of this item!")
+            'And if the calcuated amount is 0, nothing is bought or charged
+            If buyAmount = 0 Then
+                MsgBox("You cannot afford any of this item!")
+                Exit Sub
+            End If
         End If
 
         ' A whole batch costs the pre-purchase price times the amount. For example, 10 robots at
@@ -126,7 +129,7 @@ Public Class shop
 
         'Assigns amount value based on how many one can buy at that price
         maxAmount = 0
-        While itemprice < (Form1.berries)
+        While itemprice <= (Form1.berries)
             maxAmount += 1
             itemprice += originalprice
         End While
@@ -181,8 +184,11 @@ Public Class shop
         If maxSelected Then
             GetMaxAmt(basketPrice)
 
-            'And if the calcuated amount is 0
-            If buyAmount = 0 Then MsgBox("You cannot afford any of this item!")
+            'And if the calcuated amount is 0, nothing is bought or charged
+            If buyAmount = 0 Then
+                MsgBox("You cannot afford any of this item!")
+                Exit Sub
+            End If
         End If
 
 
