@@ -68,7 +68,7 @@ Public Class shop
             itemPrice *= 1.5
             priceLabel.text = "Price: " & itemPrice * buyAmount
             maxSelected = False
-            RadioButton1.Select()
+            RadioButton1.PerformClick()
 
         Else
             If options.sfx Then My.Computer.Audio.Play(My.Resources.Buzz, AudioPlayMode.Background)
@@ -204,7 +204,7 @@ Public Class shop
             basketPrice *= 1.5
             Label2.Text = "Price: " & basketPrice * buyAmount
             maxSelected = False
-            RadioButton1.Select()
+            RadioButton1.PerformClick()
 
         Else
             If options.sfx Then My.Computer.Audio.Play(My.Resources.Buzz, AudioPlayMode.Background)
