@@ -17,8 +17,8 @@ Public Class prestige
 
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         ' Each match raises the gain by one and the next pass then tests the next threshold, so
-        ' one tick can add several points. Example: 1,200 berries passes 100 (gain 0) and 500
-        ' (gain 1) but not 1,000 (gain 2), giving 2.
+        ' one tick can add several points. Example: 1,200 berries passes 100 (gain 0), 500 (gain 1)
+        ' and 1,000 (gain 2) but not 1,500 (gain 3), giving 3.
         For gain As Integer = 0 To 20
 
             If prestigePtGain = gain Then
