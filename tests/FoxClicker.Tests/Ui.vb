@@ -39,6 +39,7 @@ Friend Module Ui
     Private Sub AnswerModalBox(sender As Object, e As EventArgs)
         Dim box = Application.OpenForms.Cast(Of Form)().LastOrDefault(Function(f) f.Modal AndAlso f.Visible)
         If box Is Nothing Then Return
+        ' Mono's message box draws its text, which it keeps in msgbox_text; other boxes show a title.
         Dim text = box.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)
         Messages.Add(If(text Is Nothing, box.Text, CStr(text.GetValue(box))))
         Dim entry = Descendants(box).FirstOrDefault(Function(c) TypeOf c Is TextBox OrElse (TypeOf c Is ComboBox AndAlso CType(c, ComboBox).DropDownStyle = ComboBoxStyle.DropDown))
