@@ -60,42 +60,42 @@ Public Class lottery
         Form1.Show()
     End Sub
     Private Sub Button2_Click(sender As Object, e As EventArgs) Handles Button2.Click
+        TextBox1.Text = ""
         ten = True
         fifty = False
         hundred = False
         cAmt = False
         zero = False
-        TextBox1.Text = ""
         Label1.Text = "Bet Amount: " & Form1.berries / 10
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
+        TextBox1.Text = ""
         ten = False
         fifty = False
         hundred = False
         cAmt = False
         zero = True
-        TextBox1.Text = ""
         Label1.Text = "Bet Amount: 0"
     End Sub
 
     Private Sub Button3_Click(sender As Object, e As EventArgs) Handles Button3.Click
+        TextBox1.Text = ""
         ten = False
         fifty = True
         hundred = False
         cAmt = False
         zero = False
-        TextBox1.Text = ""
         Label1.Text = "Bet Amount: " & Form1.berries / 2
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
+        TextBox1.Text = ""
         ten = False
         fifty = False
         hundred = True
         cAmt = False
         zero = False
-        TextBox1.Text = ""
         Label1.Text = "Bet Amount: " & Form1.berries
     End Sub
 

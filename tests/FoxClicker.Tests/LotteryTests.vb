@@ -63,12 +63,14 @@ Public Class LotteryTests
                  Forms.Form1.berries = 1000
                  Forms.Form1.Button3.PerformClick()
                  With Forms.lottery
+                     .TextBox1.Text = "5"
                      .Button3.PerformClick()
                      Assert.Equal("Bet Amount: 500", .Label1.Text)
                      .Button1.PerformClick()
                      Assert.Equal(500, Forms.Form1.berries)
                      Result()
                      Forms.Form1.berries = 1000
+                     .TextBox1.Text = "5"
                      .Button4.PerformClick()
                      .Button1.PerformClick()
                      Assert.Equal(0, Forms.Form1.berries)
@@ -89,6 +91,11 @@ Public Class LotteryTests
                      .Button1.PerformClick()
                      Assert.Equal("Insufficient Funds", Messages.Last())
                      Assert.Equal(1000, Forms.Form1.berries)
+                     ' One press of a bet button after a confirmed amount is enough.
+                     .Button2.PerformClick()
+                     .Button1.PerformClick()
+                     Assert.Equal(900, Forms.Form1.berries)
+                     Result()
                  End With
              End Sub)
     End Sub
