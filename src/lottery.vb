@@ -22,6 +22,8 @@ Public Class lottery
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
         Dim randNum As Random = New Random
+        ' While a reel still turns, the running spin keeps its bet and price, so Spin does nothing.
+        If Slot1.Enabled Or Slot2.Enabled Or Slot3.Enabled Then Exit Sub
         If ten = True Then
             ' price is an Integer, so the quotient is rounded to nearest with ties to even: 25
             ' berries gives 2, 35 gives 4. With no choice made, price keeps its last value, which
@@ -66,7 +68,7 @@ Public Class lottery
         hundred = False
         cAmt = False
         zero = False
-        Label1.Text = "Bet Amount: " & Form1.berries / 10
+        Label1.Text = "Bet Amount: " & CInt(Form1.berries / 10)
     End Sub
 
     Private Sub Button7_Click(sender As Object, e As EventArgs) Handles Button7.Click
@@ -86,7 +88,7 @@ Public Class lottery
         hundred = False
         cAmt = False
         zero = False
-        Label1.Text = "Bet Amount: " & Form1.berries / 2
+        Label1.Text = "Bet Amount: " & CInt(Form1.berries / 2)
     End Sub
 
     Private Sub Button4_Click(sender As Object, e As EventArgs) Handles Button4.Click
@@ -116,10 +118,12 @@ Public Class lottery
             ElseIf enteredAmt.IndexOf("-") > -1 Then
                 MsgBox("Your amount can not be negative!")
                 TextBox1.Text = ""
+            ElseIf CDbl(enteredAmt) > Integer.MaxValue Then
+                MsgBox("Your amount is too large!")
+                TextBox1.Text = ""
             Else
                 MsgBox("Selection Confirmed.")
-                ' IsNumeric accepts fractions, so 2.5 is rounded to 2 here. A value above
-                ' Integer.MaxValue makes CInt throw an OverflowException.
+                ' IsNumeric accepts fractions, so 2.5 is rounded to 2 here.
                 confirmedAmt = CInt(enteredAmt)
                 Label1.Text = "Bet Amount: " & confirmedAmt
             End If
@@ -136,9 +140,9 @@ Public Class lottery
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
         Label4.Text = "Berries: " & Form1.berries
         If ten = True Then
-            Label1.Text = "Bet Amount: " & Form1.berries / 10
+            Label1.Text = "Bet Amount: " & CInt(Form1.berries / 10)
         ElseIf fifty = True Then
-            Label1.Text = "Bet Amount: " & Form1.berries / 2
+            Label1.Text = "Bet Amount: " & CInt(Form1.berries / 2)
         ElseIf hundred = True Then
             Label1.Text = "Bet Amount: " & Form1.berries
         End If
@@ -400,9 +404,9 @@ Public Class lottery
             ' The non-animated path updates the bet label right away instead of waiting for the
             ' next Timer1 tick.
             If ten = True Then
-                Label1.Text = "Bet Amount: " & Form1.berries / 10
+                Label1.Text = "Bet Amount: " & CInt(Form1.berries / 10)
             ElseIf fifty = True Then
-                Label1.Text = "Bet Amount: " & Form1.berries / 2
+                Label1.Text = "Bet Amount: " & CInt(Form1.berries / 2)
             ElseIf hundred = True Then
                 Label1.Text = "Bet Amount: " & Form1.berries
             End If

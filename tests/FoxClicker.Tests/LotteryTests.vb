@@ -23,6 +23,8 @@ Public Class LotteryTests
                      .Button2.PerformClick()
                      Assert.Equal("Bet Amount: 100", .Label1.Text)
                      .Button1.PerformClick()
+                     ' A second press while the reels turn takes no second bet.
+                     .Button1.PerformClick()
                      Assert.Equal(900, Forms.Form1.berries)
                      Assert.Equal(100, Forms.stats.lSpent)
                      Dim pays As New Dictionary(Of String, Integer) From {{"Try again.", 0}, {"2 of a kind!", 200}, {"3 of a kind!", 1000}, {"Jackpot!!!", 5000}}
