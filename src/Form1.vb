@@ -272,45 +272,52 @@ Public Class Form1
         Dim filePath As String = OpenFD.FileName
         ' Initialize the StreamReader.
         Dim myReader As StreamReader = File.OpenText(filePath)
-        ' Read lines of the file you need to read in.
-        berries = myReader.ReadLine
-        clickVal = myReader.ReadLine
-        bpt = myReader.ReadLine
-        tickspeed = myReader.ReadLine
-        multiplier = myReader.ReadLine
-        theme = myReader.ReadLine
-        options.sfx = myReader.ReadLine
-        options.anim = myReader.ReadLine
-        options.roll = myReader.ReadLine
-        prestige.prestigePtGain = myReader.ReadLine
-        prestige.prestigePts = myReader.ReadLine
-        prestige.prestigeNum = myReader.ReadLine
-        prestige.Reset = myReader.ReadLine
-        prestige.tsBought = myReader.ReadLine
-        prestige.tsPrice = myReader.ReadLine
-        prestige.maxBought = myReader.ReadLine
-        prestige.maxPrice = myReader.ReadLine
-        shop.maxEnabled = myReader.ReadLine
-        shop.basketBought = myReader.ReadLine
-        shop.basketPrice = myReader.ReadLine
-        shop.robotBought = myReader.ReadLine
-        shop.robotPrice = myReader.ReadLine
-        shop.genBought = myReader.ReadLine
-        shop.genPrice = myReader.ReadLine
-        shop.spgBought = myReader.ReadLine
-        shop.spgPrice = myReader.ReadLine
-        shop.wormholeBought = myReader.ReadLine
-        shop.wormholePrice = myReader.ReadLine
-        stats.bEarned = myReader.ReadLine
-        stats.bClicked = myReader.ReadLine
-        stats.bSpent = myReader.ReadLine
-        stats.lWon = myReader.ReadLine
-        stats.lLost = myReader.ReadLine
-        stats.lSpent = myReader.ReadLine
-        stats.lGained = myReader.ReadLine
-        ' Nothing is redrawn here. The labels show loaded values, and Timer1 takes the loaded tick
-        ' speed, only at the next Timer1 tick.
-        myReader.Close()
+        Try
+            ' Read lines of the file you need to read in.
+            berries = myReader.ReadLine
+            clickVal = myReader.ReadLine
+            bpt = myReader.ReadLine
+            tickspeed = myReader.ReadLine
+            multiplier = myReader.ReadLine
+            theme = myReader.ReadLine
+            options.sfx = myReader.ReadLine
+            options.anim = myReader.ReadLine
+            options.roll = myReader.ReadLine
+            prestige.prestigePtGain = myReader.ReadLine
+            prestige.prestigePts = myReader.ReadLine
+            prestige.prestigeNum = myReader.ReadLine
+            prestige.Reset = myReader.ReadLine
+            prestige.tsBought = myReader.ReadLine
+            prestige.tsPrice = myReader.ReadLine
+            prestige.maxBought = myReader.ReadLine
+            prestige.maxPrice = myReader.ReadLine
+            shop.maxEnabled = myReader.ReadLine
+            shop.basketBought = myReader.ReadLine
+            shop.basketPrice = myReader.ReadLine
+            shop.robotBought = myReader.ReadLine
+            shop.robotPrice = myReader.ReadLine
+            shop.genBought = myReader.ReadLine
+            shop.genPrice = myReader.ReadLine
+            shop.spgBought = myReader.ReadLine
+            shop.spgPrice = myReader.ReadLine
+            shop.wormholeBought = myReader.ReadLine
+            shop.wormholePrice = myReader.ReadLine
+            stats.bEarned = myReader.ReadLine
+            stats.bClicked = myReader.ReadLine
+            stats.bSpent = myReader.ReadLine
+            stats.lWon = myReader.ReadLine
+            stats.lLost = myReader.ReadLine
+            stats.lSpent = myReader.ReadLine
+            stats.lGained = myReader.ReadLine
+        Catch ex As Exception When TypeOf ex Is InvalidCastException OrElse TypeOf ex Is OverflowException
+            ' A line that is not its field's type stops the load there. The fields read before it
+            ' keep their loaded values.
+            MsgBox("This save could not be loaded: " & ex.Message)
+        Finally
+            ' Nothing is redrawn here. The labels show loaded values, and Timer1 takes the loaded tick
+            ' speed, only at the next Timer1 tick.
+            myReader.Close()
+        End Try
 
     End Sub
 

@@ -51,5 +51,12 @@ Public Class SaveAndLoadTests
                  Wait(1100)
                  Assert.Equal(800, Forms.Form1.Timer1.Interval)
              End Sub)
+        File.WriteAllLines(saveFile, {"lots", "1"})
+        Play(Sub()
+                 Typed = saveFile
+                 Forms.Form1.LoadGameToolStripMenuItem.PerformClick()
+                 Assert.StartsWith("This save could not be loaded: ", Messages.Last())
+                 Assert.Equal(500, Forms.Form1.berries)
+             End Sub)
     End Sub
 End Class
