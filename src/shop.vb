@@ -1,6 +1,6 @@
 ''' <summary>
-''' Shop screen state. Prices are Integer, and VB checks Integer arithmetic, so a price times amount
-''' above Integer.MaxValue throws OverflowException.
+''' Shop screen state. Prices are Long, so a price raised past Integer.MaxValue, or times a batch
+''' of 25, still fits.
 ''' </summary>
 Public Class shop
     Dim buyAmount As Integer = 1
@@ -11,16 +11,16 @@ Public Class shop
     Dim maxSelected As Boolean = False
 
     Public basketBought As Integer = 0
-    Public basketPrice As Integer = 25
+    Public basketPrice As Long = 25
     Public robotBought As Integer = 0
-    Public robotPrice As Integer = 100
+    Public robotPrice As Long = 100
 
     Public genBought As Integer = 0
-    Public genPrice As Integer = 1500
+    Public genPrice As Long = 1500
     Public spgBought As Integer = 0
-    Public spgPrice As Integer = 25000
+    Public spgPrice As Long = 25000
     Public wormholeBought As Integer = 0
-    Public wormholePrice As Integer = 150000
+    Public wormholePrice As Long = 150000
 
     ''' <summary>
     ''' Hides rather than closes. Closing would dispose the form, which runs shop_Disposed and loses
@@ -35,7 +35,7 @@ Public Class shop
     ''' ByRef lets the caller's own count and price fields change. The labels are As Object, so .text
     ''' is resolved at run time.
     ''' </summary>
-    Public Sub Item_Buy(ByRef itemBought As Integer, ByRef itemPrice As Integer,
+    Public Sub Item_Buy(ByRef itemBought As Integer, ByRef itemPrice As Long,
     boughtLabel As Object, priceLabel As Object, itemBPS As Integer)
 
         'Auto calculates how many you can buy
@@ -62,8 +62,8 @@ Public Class shop
             Form1.berries -= itemPrice * buyAmount
             stats.bSpent += itemPrice * buyAmount
             BerryLabel.Text = "Berries: " & Form1.berries
-            ' The price rises once per purchase, whatever the batch size. Integer times 1.5 is
-            ' rounded back to Integer with ties going to the even number: 25 becomes 38, then 57,
+            ' The price rises once per purchase, whatever the batch size. Long times 1.5 is
+            ' rounded back to Long with ties going to the even number: 25 becomes 38, then 57,
             ' then 86.
             itemPrice *= 1.5
             priceLabel.text = "Price: " & itemPrice * buyAmount
@@ -124,8 +124,8 @@ Public Class shop
     ''' price 25 with 90 berries gives 3. The ByRef price is stepped during the loop and restored
     ''' before returning.
     ''' </summary>
-    Public Sub GetMaxAmt(ByRef itemprice As Integer)
-        Dim originalprice As Integer = itemprice
+    Public Sub GetMaxAmt(ByRef itemprice As Long)
+        Dim originalprice As Long = itemprice
 
         'Assigns amount value based on how many one can buy at that price
         maxAmount = 0

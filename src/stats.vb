@@ -1,6 +1,6 @@
 Public Class stats
     ' Counted by Form1 (clicks and ticks), shop (purchases) and lottery (spins).
-    Public bEarned, bClicked, bSpent, lWon, lLost, lSpent, lGained As Integer
+    Public bEarned, bClicked, bSpent, lWon, lLost, lSpent, lGained As Long
 
     Private Sub stats_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         Timer1.Start()

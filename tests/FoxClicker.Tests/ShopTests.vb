@@ -44,6 +44,13 @@ Public Class ShopTests
                      Assert.Equal(9000 - 625, Forms.Form1.berries)
                      .Button2.PerformClick()
                      Assert.Equal(11, .robotBought)
+                     ' Prices outgrow Integer after a couple dozen copies.
+                     Forms.Form1.berries = 2000000000
+                     .wormholePrice = 1500000000
+                     .Button5.PerformClick()
+                     Assert.Equal(2250000000L, .wormholePrice)
+                     .RadioButton3.PerformClick()
+                     Assert.Equal("Price: 56250000000", .Label9.Text)
                  End With
              End Sub)
     End Sub
