@@ -65,7 +65,7 @@ Public Class Form1
         prestige.Location = New Point(xPos + 420, yPos + 20)
     End Sub
 
-    Private Sub Form1_Disposed(sender As Object, e As EventArgs) Handles Me.FormClosed
+    Private Sub Form1_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
         ' Shop and prestige are closed with the main form only while prestige.Reset is False. When
         ' it is True they are left open.
         If prestige.Reset = False Then

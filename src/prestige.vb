@@ -64,7 +64,7 @@ Public Class prestige
 
     End Sub
 
-    Private Sub prestige_Disposed(ByVal sender As System.Object, ByVal e As System.EventArgs) _
+    Private Sub prestige_FormClosed(ByVal sender As System.Object, ByVal e As System.EventArgs) _
         Handles Me.FormClosed
         ' A hard reset sets Reset before closing this form, so Form1 and shop are only closed when
         ' the form goes away another way.

@@ -23,8 +23,8 @@ Public Class shop
     Public wormholePrice As Long = 150000
 
     ''' <summary>
-    ''' Hides rather than closes. Closing would dispose the form, which runs shop_Disposed and loses
-    ''' the counts and prices kept here.
+    ''' Hides rather than closes. Closing would dispose the form, which runs shop_FormClosed and
+    ''' loses the counts and prices kept here.
     ''' </summary>
     Private Sub Button6_Click(sender As Object, e As EventArgs) Handles Button6.Click
         Form1.Show()
@@ -82,7 +82,7 @@ Public Class shop
     ''' When prestige.Reset is False, closing the shop also closes Form1 and prestige. When it is
     ''' True, both stay open.
     ''' </summary>
-    Private Sub shop_Disposed(sender As Object, e As EventArgs) Handles Me.FormClosed
+    Private Sub shop_FormClosed(sender As Object, e As EventArgs) Handles Me.FormClosed
         If prestige.Reset = False Then
             Form1.Close()
             prestige.Close()
