@@ -57,8 +57,8 @@ Public Class shop
 
             'Update label counters
             boughtLabel.text = "Bought: " & itemBought
-            ' Unlike baskets, these items raise bPT rather than clickVal.
-            Form1.bPT += itemBPS * buyAmount
+            ' Unlike baskets, these items raise bpt rather than clickVal.
+            Form1.bpt += itemBPS * buyAmount
             Form1.berries -= itemPrice * buyAmount
             stats.bSpent += itemPrice * buyAmount
             BerryLabel.Text = "Berries: " & Form1.berries
@@ -192,7 +192,7 @@ Public Class shop
         End If
 
 
-        ' Same flow as Item_Buy, except baskets raise clickVal instead of bPT.
+        ' Same flow as Item_Buy, except baskets raise clickVal instead of bpt.
         If basketPrice * buyAmount <= Form1.berries Then 'Prices go up by 50% after purchase
             If options.sfx Then My.Computer.Audio.Play(My.Resources.ChaChing, AudioPlayMode.Background)
             basketBought += 1 * buyAmount
