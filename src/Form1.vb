@@ -26,8 +26,7 @@ Public Class Form1
         ' Interval is set after Start, and a changed interval still applies to the running timer.
         ' Each tick sets it again, since prestige, Hard Reset and Load Game change tickspeed.
         Timer1.Interval = tickspeed
-        ' The string "0" is converted to index 0 by implicit conversion.
-        options.ComboBox1.SelectedIndex = "0"
+        options.ComboBox1.SelectedIndex = 0
         theme = "blue"
     End Sub
 
