@@ -6,7 +6,6 @@ Public Class lottery
     Dim price As Integer
     Dim ten, fifty, hundred, cAmt, zero As Boolean
     Dim enteredAmt As String
-    Dim y, x As Integer
     Dim confirmedAmt As Integer
     Dim costume1, costume2, costume3 As Integer
     Dim number1, number2, number3 As Integer
@@ -21,7 +20,6 @@ Public Class lottery
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
-        Dim randNum As Random = New Random
         ' While a reel still turns, the running spin keeps its bet and price, so Spin does nothing.
         If Slot1.Enabled Or Slot2.Enabled Or Slot3.Enabled Then Exit Sub
         If ten = True Then
