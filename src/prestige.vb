@@ -24,12 +24,12 @@ Public Class prestige
             If prestigePtGain = gain Then
 
                 ' Gains 1 to 9 need gain × 500 berries; gains 10 to 20 need gain × 1,000.
-                If gain > 0 And gain < 10 And Form1.berries >= gain * 5 * 100 Then
+                If gain > 0 And gain < 10 And Form1.berries >= gain * 500 Then
                     prestigePtGain += 1
                     Label6.Text = "Point Gain: " & prestigePtGain
                 End If
 
-                If gain >= 10 And Form1.berries >= gain * 10 * 100 Then
+                If gain >= 10 And Form1.berries >= gain * 1000 Then
                     prestigePtGain += 1
                     Label6.Text = "Point Gain: " & prestigePtGain
                 End If
@@ -48,7 +48,7 @@ Public Class prestige
 
             If prestigePtGain = gain Then
 
-                If Form1.berries >= gain * 100 * 100 Then
+                If Form1.berries >= gain * 10000 Then
                     prestigePtGain += 1
                     Label6.Text = "Point Gain: " & prestigePtGain
                 End If
