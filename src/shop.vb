@@ -53,7 +53,7 @@ Public Class shop
         ' 100 cost 1000.
         If itemPrice * buyAmount <= Form1.berries Then
             If options.sfx Then My.Computer.Audio.Play(My.Resources.ChaChing, AudioPlayMode.Background)
-            itemBought += 1 * buyAmount
+            itemBought += buyAmount
 
             'Update label counters
             boughtLabel.text = "Bought: " & itemBought
@@ -129,7 +129,7 @@ Public Class shop
 
         'Assigns amount value based on how many one can buy at that price
         maxAmount = 0
-        While itemprice <= (Form1.berries)
+        While itemprice <= Form1.berries
             maxAmount += 1
             itemprice += originalprice
         End While
@@ -195,9 +195,9 @@ Public Class shop
         ' Same flow as Item_Buy, except baskets raise clickVal instead of bpt.
         If basketPrice * buyAmount <= Form1.berries Then 'Prices go up by 50% after purchase
             If options.sfx Then My.Computer.Audio.Play(My.Resources.ChaChing, AudioPlayMode.Background)
-            basketBought += 1 * buyAmount
+            basketBought += buyAmount
             Label1.Text = "Bought: " & basketBought
-            Form1.clickVal += 1 * buyAmount
+            Form1.clickVal += buyAmount
             Form1.berries -= basketPrice * buyAmount
             stats.bSpent += basketPrice * buyAmount
             BerryLabel.Text = "Berries: " & Form1.berries
