@@ -185,7 +185,7 @@ Public Class Form1
     End Sub
 
     Private Sub PrestigeToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles PrestigeToolStripMenuItem.Click
-        MsgBox("Not gonna lie, prestige is the main part that confuses new players. Pretty much what you do " + "is give up almost everything you have now to gain a LOT more berries later. Trust me, it's worth it. More info on the prestige screen!")
+        MsgBox("Not gonna lie, prestige is the main part that confuses new players. Pretty much what you do is give up almost everything you have now to gain a LOT more berries later. Trust me, it's worth it. More info on the prestige screen!")
     End Sub
 
     Private Sub LotteryToolStripMenuItem_Click(sender As Object, e As EventArgs) Handles LotteryToolStripMenuItem.Click
